@@ -53,7 +53,9 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub Procedura_guidata_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Procedura_guidata_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        inizializzazione()
+
         ' rimozione tab personal
         ReDim tabs(0 To TabControl1.TabCount - 1)
 
@@ -126,7 +128,7 @@ Partial Public Class Procedura_guidata
         Return CUInt(valore * 2 ^ nr_bit)
     End Function
 
-    Private Sub Procedura_guidata_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Procedura_guidata_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' chiusura porta seriale
         If mCom.Serial_isOpen() Then
             mCom.Serial_Close()
@@ -366,7 +368,7 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         Timer2_action()
     End Sub
 
