@@ -478,7 +478,7 @@ Partial Public Class Procedura_guidata
             Dim par As System.IO.Ports.Parity
             If cmbModbusParity.SelectedIndex = 0 Then
                 par = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 par = Parity.Even
             Else
                 par = Parity.Odd
