@@ -1,0 +1,108 @@
+Public Class ConnessioneTests
+
+    Private Shared Function ricercaAutomatica(f As Procedura_guidata) As Boolean
+        Clic(f.btnAvanti)
+        Clic(f.btnRicercaAut)
+        Return Attendi(Function() Campo(f, "stato") <> 2, 30)
+    End Function
+
+    <Theory>
+    <InlineData(1, 1)>
+    <InlineData(3, 3)>
+    Public Sub RicercaAutomatica_TrovaIlDispositivo(indirizzo As Integer, tentativi As Integer)
+        Using d As New Dispositivo("S203T " & indirizzo & " 105")
+            Dim f As Procedura_guidata = NuovaFinestra()
+            Try
+                Assert.True(ricercaAutomatica(f))
+                Assert.Equal("Connected to S203T : /dev/ttyUSB0 Addr : " & indirizzo & " Baud : 2400 Parity : None", UltimoMessaggio())
+                Assert.Equal(tentativi + 1, Campo(f, "ra_tent"))
+                Assert.True(Esegui(Function() f.pBarRicercaAut.Value > 0))
+                Assert.Same(f.TabPage27, Pagina(f))
+                Assert.Equal("Connected: S203T - FW 105", Esegui(Function() f.txtStato.Text))
+            Finally
+                Chiudi(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RicercaAutomatica_SenzaDispositivo_NonTrovato()
+        Using d As New Dispositivo("S203T 200 105")
+            Dim f As Procedura_guidata = NuovaFinestra()
+            Try
+                Assert.True(ricercaAutomatica(f))
+                Assert.Equal("No device found", UltimoMessaggio())
+                Assert.Same(f.TabPage30, Pagina(f))
+            Finally
+                Chiudi(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StopRicerca_TornaAllaPaginaDiConnessione()
+        Using d As New Dispositivo("S203T 200 105")
+            Dim f As Procedura_guidata = NuovaFinestra()
+            Try
+                Clic(f.btnAvanti)
+                Clic(f.btnRicercaAut)
+                Assert.True(Attendi(Function() f.pBarRicercaAut.Value > 0, 5))
+                Clic(f.btnStopRicAut)
+
+                Assert.False(Esegui(Function() f.Timer3.Enabled))
+                Assert.False(Esegui(Function() CType(Campo(f, "mCom"), Controlli.clsSeriale).Serial_isOpen()))
+                Assert.Same(f.TabPage30, Pagina(f))
+                Assert.Equal("Not connected", Esegui(Function() f.txtStato.Text))
+                Assert.True(Esegui(Function() f.btnIndietro.Enabled))
+                Assert.False(Esegui(Function() f.btnAvanti.Enabled))
+            Finally
+                Chiudi(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnessioneManuale_IndirizzoErratoPoiGiusto()
+        Using d As New Dispositivo("S203T 5 105")
+            Dim f As Procedura_guidata = NuovaFinestra()
+            Try
+                Clic(f.btnAvanti)
+                Clic(f.btnRicercaMan)
+                Assert.Same(f.TabPage1, Pagina(f))
+                Assert.True(Esegui(Function() f.btnAvanti.Enabled And f.btnIndietro.Enabled And f.Timer2.Enabled))
+                Assert.Equal("/dev/ttyUSB0", Esegui(Function() f.cmbModbusCom.SelectedItem))
+
+                Esegui(Sub() f.numModbusAddr.Value = 4)
+                Clic(f.btnAvanti)
+                Assert.Equal("Not connected: the device does not answer", UltimoMessaggio())
+                Assert.Same(f.TabPage1, Pagina(f))
+
+                Esegui(Sub() f.numModbusAddr.Value = 5)
+                Clic(f.btnAvanti)
+                Assert.Equal("Connected to S203T : /dev/ttyUSB0 Addr : 5 Baud : 2400 Parity : None", UltimoMessaggio())
+                Assert.Same(f.TabPage27, Pagina(f))
+                Assert.False(Esegui(Function() f.Timer2.Enabled))
+            Finally
+                Chiudi(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnessioneManuale_S203TA()
+        Using d As New Dispositivo("S203TA 1 107")
+            Dim f As Procedura_guidata = NuovaFinestra()
+            Try
+                Clic(f.btnAvanti)
+                Clic(f.btnRicercaMan)
+                Clic(f.btnAvanti)
+                Assert.StartsWith("Connected to S203TA : /dev/ttyUSB0 Addr : 1", UltimoMessaggio())
+                Assert.Equal("Connected: S203TA - FW 107", Esegui(Function() f.txtStato.Text))
+                Assert.Equal(1, Campo(f, "offline_Type"))
+            Finally
+                Chiudi(f)
+            End Try
+        End Using
+    End Sub
+
+End Class
