@@ -42,8 +42,13 @@ Public Class clsSeriale
 
     Public Sub Serial_Close()
         If fs IsNot Nothing Then
-            fs.Dispose()
+            Dim f As FileStream = fs
             fs = Nothing
+            Try
+                f.Dispose()
+            Catch ex As IOException
+                ' la porta e' sparita (adattatore o dispositivo tolto): non resta nulla da chiudere
+            End Try
         End If
     End Sub
 
