@@ -270,7 +270,9 @@ Partial Public Class Procedura_guidata
 
     Private Sub nuovaTab()
         ' This assumes exactly one page is showing. The page stored at tabs(stato) replaces it, so
-        ' every stato value must be a valid index into tabs.
+        ' every stato value must be a valid index into tabs. The focus leaves the old page first:
+        ' under Mono, removing the page that holds the focus fails while the control has no page.
+        Me.ActiveControl = TabControl1
         TabControl1.TabPages.RemoveAt(0)
         TabControl1.TabPages.Add(tabs(stato))
 

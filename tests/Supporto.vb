@@ -122,9 +122,12 @@ Public Module UI
                End Sub)
     End Sub
 
-    ''' <summary>Clic su un pulsante del form, come lo fa l'utente.</summary>
+    ''' <summary>Clic su un pulsante del form, come lo fa l'utente: il pulsante prende il fuoco.</summary>
     Public Sub Clic(b As Button)
-        Esegui(Sub() b.PerformClick())
+        Esegui(Sub()
+                   b.Focus()
+                   b.PerformClick()
+               End Sub)
     End Sub
 
     ''' <summary>La pagina che il form mostra (una sola alla volta).</summary>
