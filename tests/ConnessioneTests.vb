@@ -10,40 +10,31 @@ Public Class ConnessioneTests
     <InlineData(1, 1)>
     <InlineData(3, 3)>
     Public Sub RicercaAutomatica_TrovaIlDispositivo(indirizzo As Integer, tentativi As Integer)
-        Using d As New Dispositivo("S203T " & indirizzo & " 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T " & indirizzo & " 105",
+            Sub(f)
                 Assert.True(ricercaAutomatica(f))
                 Assert.Equal("Connected to S203T : /dev/ttyUSB0 Addr : " & indirizzo & " Baud : 2400 Parity : None", UltimoMessaggio())
                 Assert.Equal(tentativi + 1, Campo(f, "ra_tent"))
                 Assert.True(Esegui(Function() f.pBarRicercaAut.Value > 0))
                 Assert.Same(f.TabPage27, Pagina(f))
                 Assert.Equal("Connected: S203T - FW 105", Esegui(Function() f.txtStato.Text))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub RicercaAutomatica_SenzaDispositivo_NonTrovato()
-        Using d As New Dispositivo("S203T 200 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T 200 105",
+            Sub(f)
                 Assert.True(ricercaAutomatica(f))
                 Assert.Equal("No device found", UltimoMessaggio())
                 Assert.Same(f.TabPage30, Pagina(f))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub StopRicerca_TornaAllaPaginaDiConnessione()
-        Using d As New Dispositivo("S203T 200 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T 200 105",
+            Sub(f)
                 Clic(f.btnAvanti)
                 Clic(f.btnRicercaAut)
                 Assert.True(Attendi(Function() f.pBarRicercaAut.Value > 0, 5))
@@ -55,17 +46,13 @@ Public Class ConnessioneTests
                 Assert.Equal("Not connected", Esegui(Function() f.txtStato.Text))
                 Assert.True(Esegui(Function() f.btnIndietro.Enabled))
                 Assert.False(Esegui(Function() f.btnAvanti.Enabled))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub ConnessioneManuale_IndirizzoErratoPoiGiusto()
-        Using d As New Dispositivo("S203T 5 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T 5 105",
+            Sub(f)
                 Clic(f.btnAvanti)
                 Clic(f.btnRicercaMan)
                 Assert.Same(f.TabPage1, Pagina(f))
@@ -82,27 +69,18 @@ Public Class ConnessioneTests
                 Assert.Equal("Connected to S203T : /dev/ttyUSB0 Addr : 5 Baud : 2400 Parity : None", UltimoMessaggio())
                 Assert.Same(f.TabPage27, Pagina(f))
                 Assert.False(Esegui(Function() f.Timer2.Enabled))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub ConnessioneManuale_S203TA()
-        Using d As New Dispositivo("S203TA 1 107")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
-                Clic(f.btnAvanti)
-                Clic(f.btnRicercaMan)
-                Clic(f.btnAvanti)
+        ConFinestra("S203TA 1 107",
+            Sub(f)
+                ConnettiManuale(f)
                 Assert.StartsWith("Connected to S203TA : /dev/ttyUSB0 Addr : 1", UltimoMessaggio())
                 Assert.Equal("Connected: S203TA - FW 107", Esegui(Function() f.txtStato.Text))
                 Assert.Equal(1, Campo(f, "offline_Type"))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
 End Class

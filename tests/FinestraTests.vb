@@ -2,12 +2,9 @@ Public Class FinestraTests
 
     <Fact>
     Public Sub Home_TornaAllaPaginaInizialeComeAllAvvio()
-        Using d As New Dispositivo("S203T 1 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
-                Clic(f.btnAvanti)
-                Clic(f.btnRicercaMan)
-                Clic(f.btnAvanti)
+        ConFinestra("S203T 1 105",
+            Sub(f)
+                ConnettiManuale(f)
                 Clic(f.btnTestCfg)
                 Assert.True(Esegui(Function() f.Timer4.Enabled And f.ButtonHome.Enabled))
 
@@ -18,39 +15,32 @@ Public Class FinestraTests
                 Assert.Equal("Not connected", Esegui(Function() f.txtStato.Text))
                 Assert.False(Esegui(Function() f.btnIndietro.Enabled Or f.ButtonHome.Enabled))
                 Assert.True(Esegui(Function() f.btnAvanti.Enabled))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub Esci_ChiudeLaFinestraELaPorta()
-        Using d As New Dispositivo("S203T 1 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Clic(f.btnAvanti)
-            Clic(f.btnRicercaMan)
-            Clic(f.btnAvanti)
-            Dim porta As Controlli.clsSeriale = Campo(f, "mCom")
-            Assert.True(Esegui(Function() porta.Serial_isOpen()))
+        ConFinestra("S203T 1 105",
+            Sub(f)
+                ConnettiManuale(f)
+                Dim porta As Controlli.clsSeriale = Campo(f, "mCom")
+                Assert.True(Esegui(Function() porta.Serial_isOpen()))
 
-            Esegui(Sub() f.ExitToolStripMenuItem.PerformClick())
-            Assert.True(Esegui(Function() f.IsDisposed OrElse Not f.Visible))
-            Assert.False(Esegui(Function() porta.Serial_isOpen()))
-        End Using
+                Esegui(Sub() f.ExitToolStripMenuItem.PerformClick())
+                Assert.True(Esegui(Function() f.IsDisposed OrElse Not f.Visible))
+                Assert.False(Esegui(Function() porta.Serial_isOpen()))
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub Help_DalPulsanteEDalMenu()
-        Dim f As Procedura_guidata = NuovaFinestra()
-        Try
-            Clic(f.btnHelp)
-            Esegui(Sub() f.HelpToolStripMenuItem1.PerformClick())
-            Assert.Equal(2, Messaggi.Count)
-            Assert.All(Messaggi, Sub(m) Assert.StartsWith("EasyS203TTA configures S203T and S203TA devices", m))
-        Finally
-            Chiudi(f)
-        End Try
+        ConFinestra(Nothing,
+            Sub(f)
+                Clic(f.btnHelp)
+                Esegui(Sub() f.HelpToolStripMenuItem1.PerformClick())
+                Assert.Equal(2, Messaggi.Count)
+                Assert.All(Messaggi, Sub(m) Assert.StartsWith("EasyS203TTA configures S203T and S203TA devices", m))
+            End Sub)
     End Sub
 
 End Class

@@ -9,9 +9,7 @@ Public Class PaginaTestTests
     End Function
 
     Private Shared Sub apriPaginaTest(f As Procedura_guidata)
-        Clic(f.btnAvanti)
-        Clic(f.btnRicercaMan)
-        Clic(f.btnAvanti)
+        ConnettiManuale(f)
         Clic(f.btnTestCfg)
         Assert.Same(f.TabPage33, Pagina(f))
         Assert.True(Attendi(Function() energia(f) >= 0, 10))
@@ -19,9 +17,8 @@ Public Class PaginaTestTests
 
     <Fact>
     Public Sub ValoriInDiretta_SeguonoIlDispositivo()
-        Using d As New Dispositivo("S203T 1 105 --errori 2 --fasi-bc")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T 1 105 --errori 2 --fasi-bc",
+            Sub(f)
                 apriPaginaTest(f)
                 Dim e1 As Long = energia(f)
                 Assert.True(Attendi(Function() energia(f) > e1, 10))
@@ -32,17 +29,13 @@ Public Class PaginaTestTests
                 Assert.StartsWith("-", Esegui(Function() f.txtC4.Text))
                 Assert.Equal({False, True, False, True}, {acceso(f.picLedErroreFaseA), acceso(f.picLedErroreFaseB), acceso(f.picLedErroreFaseC), acceso(f.picFlagFasiBeCinvertite)})
                 Assert.Equal(100, Esegui(Function() f.pBarReading.Value))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub AzzeraEnergia_AnnullaNonCambiaOKAzzera()
-        Using d As New Dispositivo("S203T 1 105")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T 1 105",
+            Sub(f)
                 apriPaginaTest(f)
                 Assert.True(Attendi(Function() energia(f) > 200, 15))
 
@@ -56,17 +49,13 @@ Public Class PaginaTestTests
                 Assert.True(Campo(f, "azzeraEnergia"))
                 Assert.True(Attendi(Function() Not Campo(f, "azzeraEnergia"), 5))
                 Assert.True(Attendi(Function() energia(f) < 200, 5))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub Diagnostica_MostraSW2_AvantiRiprendeIndietroMenu()
-        Using d As New Dispositivo("S203T 1 105 --sw2 181")
-            Dim f As Procedura_guidata = NuovaFinestra()
-            Try
+        ConFinestra("S203T 1 105 --sw2 181",
+            Sub(f)
                 apriPaginaTest(f)
                 Clic(f.btnDiagnostica)
                 Assert.Same(f.TabPage5, Pagina(f))
@@ -80,26 +69,21 @@ Public Class PaginaTestTests
                 Clic(f.btnDiagnostica)
                 Clic(f.btnIndietro)
                 Assert.Same(f.TabPage27, Pagina(f))
-            Finally
-                Chiudi(f)
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub DispositivoSparito_LetturaFermaErroreUnaVolta()
-        Dim f As Procedura_guidata = NuovaFinestra()
-        Try
-            Using d As New Dispositivo("S203T 1 105")
-                apriPaginaTest(f)
-            End Using
-            Assert.True(Attendi(Function() Not f.Timer4.Enabled, 10))
-            Threading.Thread.Sleep(3000)
-            Assert.Equal(1, Esegui(Function() Messaggi.Where(Function(m) m = "Error while reading from the device").Count()))
-            Assert.False(Esegui(Function() f.Timer4.Enabled OrElse CType(Campo(f, "mCom"), Controlli.clsSeriale).Serial_isOpen()))
-        Finally
-            Chiudi(f)
-        End Try
+        ConFinestra(Nothing,
+            Sub(f)
+                Using d As New Dispositivo("S203T 1 105")
+                    apriPaginaTest(f)
+                End Using
+                Assert.True(Attendi(Function() Not f.Timer4.Enabled, 10))
+                Threading.Thread.Sleep(3000)
+                Assert.Equal(1, Esegui(Function() Messaggi.Where(Function(m) m = "Error while reading from the device").Count()))
+                Assert.False(Esegui(Function() f.Timer4.Enabled OrElse CType(Campo(f, "mCom"), Controlli.clsSeriale).Serial_isOpen()))
+            End Sub)
     End Sub
 
 End Class

@@ -122,6 +122,32 @@ Public Module UI
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Avvia il dispositivo sostitutivo (se dispositivo non e' Nothing) e la procedura guidata,
+    ''' esegue la prova e chiude entrambi.
+    ''' </summary>
+    Public Sub ConFinestra(dispositivo As String, prova As Action(Of Procedura_guidata))
+        Dim d As Dispositivo = If(dispositivo Is Nothing, Nothing, New Dispositivo(dispositivo))
+        Try
+            Dim f As Procedura_guidata = NuovaFinestra()
+            Try
+                prova(f)
+            Finally
+                Chiudi(f)
+            End Try
+        Finally
+            If d IsNot Nothing Then d.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Pagina iniziale, Avanti, connessione manuale con i valori proposti, Avanti: il menu.</summary>
+    Public Sub ConnettiManuale(f As Procedura_guidata)
+        Clic(f.btnAvanti)
+        Clic(f.btnRicercaMan)
+        Clic(f.btnAvanti)
+        Assert.Same(f.TabPage27, Pagina(f))
+    End Sub
+
     ''' <summary>Clic su un pulsante del form, come lo fa l'utente: il pulsante prende il fuoco.</summary>
     Public Sub Clic(b As Button)
         Esegui(Sub()
