@@ -173,13 +173,13 @@ Public Class Dispositivo
         Do Until IO.Directory.Exists(IO.Path.Combine(dir, "stubs"))
             dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
         Loop
-        p = Process.Start(New ProcessStartInfo("bash", IO.Path.Combine(dir, "stubs", "avvia_dispositivo.sh") + " " + argomenti) With {.UseShellExecute = False})
-        Dim fine As Date = Date.Now.AddSeconds(10)
-        Do Until IO.File.Exists("/dev/ttyUSB0") OrElse Date.Now > fine
-            Threading.Thread.Sleep(100)
-        Loop
-        ' tempo per l'avvio di mono nel dispositivo
-        Threading.Thread.Sleep(1500)
+        ' pronto quando il dispositivo scrive la sua prima riga (tipo, indirizzo, porta)
+        Dim avviato As New Threading.ManualResetEvent(False)
+        p = New Process With {.StartInfo = New ProcessStartInfo("bash", IO.Path.Combine(dir, "stubs", "avvia_dispositivo.sh") + " " + argomenti) With {.UseShellExecute = False, .RedirectStandardOutput = True}}
+        AddHandler p.OutputDataReceived, Sub(s, e) avviato.Set()
+        p.Start()
+        p.BeginOutputReadLine()
+        Assert.True(avviato.WaitOne(15000), "il dispositivo non si avvia")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
