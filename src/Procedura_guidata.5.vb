@@ -344,9 +344,8 @@ Partial Public Class Procedura_guidata
             apriSeriale()
 
             If azzeraEnergia Then
+                ' i due totali (registri 232-235) scritti a zero
                 Dim z(3) As Integer
-                setUnsignedLong(z, 0, 0)
-                setUnsignedLong(z, 2, 0)
                 If mRtu.Write_Multiple_Register(232, 4, z).Length = 0 Then
                     rcvModbusError(Nothing)
                     Exit Sub

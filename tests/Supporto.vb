@@ -94,10 +94,6 @@ Public Module UI
         Return Esegui(Function() campoOggetto(f, nome))
     End Function
 
-    Public Sub ImpostaCampo(f As Procedura_guidata, nome As String, valore As Object)
-        Esegui(Sub() GetType(Procedura_guidata).GetField(nome, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, valore))
-    End Sub
-
     ''' <summary>Crea e mostra la procedura guidata come fa l'avvio del programma.</summary>
     Public Function NuovaFinestra() As Procedura_guidata
         SyncLock Messaggi
