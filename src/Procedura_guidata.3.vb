@@ -78,6 +78,8 @@ Partial Public Class Procedura_guidata
         ' inizializzazione dei controlli parametrici
         cmbModbusParity.SelectedIndex = 0
         cmbModbusBaud.SelectedIndex = 0
+        cmbFrequenzaRete.SelectedIndex = 0
+        cmbMBon.SelectedIndex = 1
 
         txtStato.Text = My.Resources.StNonConnesso
 

@@ -124,6 +124,15 @@ Public Class ConfigurazioneTests
             Assert.Equal(181, Banco(f.picSW2_1, f.picSW2_2, f.picSW2_3, f.picSW2_4, f.picSW2_5, f.picSW2_6, f.picSW2_7, f.picSW2_8))
             Assert.Equal({1, 2, 2, 1, 0, 1}, Esegui(Function() New Integer() {f.ComboBoxPresenzaTA.SelectedIndex, f.ComboBoxRitrasmissione.SelectedIndex, f.ComboBoxTipoUscita.SelectedIndex, f.cmbTipoAlimentazione.SelectedIndex, f.cmbTipoInserzione.SelectedIndex, f.cmbMaxCorrenteCT1000.SelectedIndex}))
             Assert.Equal(100D, Esegui(Function() f.numMaxOut.Value))
+
+            ' la configurazione letta si salva per intero
+            Dim nome As String = file("dal-dispositivo.s203t")
+            Clic(f.btnChangeCfg)
+            Clic(f.btnAvanti)
+            Clic(f.btnAvanti)
+            FileDaScegliere = nome
+            Clic(f.btnSaveCfgFile)
+            Assert.Equal(17, IO.File.ReadAllLines(nome).Count(Function(r) r.Contains("=")))
             End Sub)
     End Sub
 
