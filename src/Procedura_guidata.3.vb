@@ -299,9 +299,9 @@ Partial Public Class Procedura_guidata
             For k As Integer = 0 To c.Length - 1
                 ' Each port is probed at 2400 baud, no parity, address 1.
                 If checkConnected(c(k), 2400, 0, 1) Then
-                    txtStato.Text = My.Resources.StNonConnesso
+                    showStatoConnesso()
 
-                    Return (False)
+                    Return (True)
                 End If
             Next
         End If
