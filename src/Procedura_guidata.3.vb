@@ -299,6 +299,8 @@ Partial Public Class Procedura_guidata
             For k As Integer = 0 To c.Length - 1
                 ' Each port is probed at 2400 baud, no parity, address 1.
                 If checkConnected(c(k), 2400, 0, 1) Then
+                    ' the send goes to the port where the device answered
+                    cmbModbusCom.SelectedIndex = k
                     showStatoConnesso()
 
                     Return (True)

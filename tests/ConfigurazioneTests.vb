@@ -175,25 +175,30 @@ Public Class ConfigurazioneTests
     Public Sub Offline_DaFileAlDispositivo_TrovaEInvia()
         Dim nome As String = file("offline.s203t")
         IO.File.WriteAllText(nome, IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.s203t")).Replace("FASE_RITRASMESSA=Phase A,0", "FASE_RITRASMESSA=Phase C,2").Replace("MAX_OUT=5", "MAX_OUT=7.5"))
-        ConFinestra("S203T 1 105",
-            Sub(f)
-            Clic(f.btnAvanti)
-            Clic(f.btnOffline)
-            Clic(f.btnS203T)
-            Clic(f.btnAvanti)
-            Clic(f.btnModCfg)
-            FileDaScegliere = nome
-            Clic(f.btnLoadFile)
-            Clic(f.btnSendStrum)
-            Assert.Equal("Configuration sent to the device", UltimoMessaggio())
-            Assert.Equal("Connected: S203T - FW 105", Esegui(Function() f.txtStato.Text))
+        ' /dev/ttyUSB1 e' provata per prima, ma li' risponde solo l'indirizzo 5: il dispositivo e'
+        ' trovato su /dev/ttyUSB0 e l'invio va li'
+        Using altro As New Dispositivo("S203T 5 105", "/dev/ttyUSB1")
+            ConFinestra("S203T 1 105",
+                Sub(f)
+                Clic(f.btnAvanti)
+                Clic(f.btnOffline)
+                Clic(f.btnS203T)
+                Clic(f.btnAvanti)
+                Clic(f.btnModCfg)
+                FileDaScegliere = nome
+                Clic(f.btnLoadFile)
+                Clic(f.btnSendStrum)
+                Assert.Equal("Configuration sent to the device", UltimoMessaggio())
+                Assert.Equal("Connected: S203T - FW 105", Esegui(Function() f.txtStato.Text))
+                Assert.Equal("/dev/ttyUSB0", Esegui(Function() f.cmbModbusCom.SelectedItem))
 
-            Clic(f.ButtonHome)
-            ConnettiManuale(f)
-            Clic(f.btnModCfg)
-            Clic(f.btnLoadStrum)
-            Assert.Equal({2D, 7.5D}, Esegui(Function() New Decimal() {f.ComboBoxFaseRitrasmessa.SelectedIndex, f.numMaxOut.Value}))
-            End Sub)
+                Clic(f.ButtonHome)
+                ConnettiManuale(f)
+                Clic(f.btnModCfg)
+                Clic(f.btnLoadStrum)
+                Assert.Equal({2D, 7.5D}, Esegui(Function() New Decimal() {f.ComboBoxFaseRitrasmessa.SelectedIndex, f.numMaxOut.Value}))
+                End Sub)
+        End Using
     End Sub
 
     <Fact>

@@ -158,13 +158,13 @@ Public Module UI
     End Function
 End Module
 
-''' <summary>Il dispositivo sostitutivo dietro /dev/ttyUSB0, avviato con stubs/avvia_dispositivo.sh.</summary>
+''' <summary>Il dispositivo sostitutivo dietro porta (/dev/ttyUSB0), avviato con stubs/avvia_dispositivo.sh.</summary>
 Public Class Dispositivo
     Implements IDisposable
 
     Private ReadOnly p As Process
 
-    Public Sub New(argomenti As String)
+    Public Sub New(argomenti As String, Optional porta As String = "/dev/ttyUSB0")
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until IO.Directory.Exists(IO.Path.Combine(dir, "stubs"))
             dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
@@ -173,6 +173,7 @@ Public Class Dispositivo
         Dim avviato As New Threading.ManualResetEvent(False)
         p = New Process With {.StartInfo = New ProcessStartInfo("bash", IO.Path.Combine(dir, "stubs", "avvia_dispositivo.sh") + " " + argomenti) With {.UseShellExecute = False, .RedirectStandardOutput = True}}
         AddHandler p.OutputDataReceived, Sub(s, e) avviato.Set()
+        p.StartInfo.EnvironmentVariables("PORTA") = porta
         p.Start()
         p.BeginOutputReadLine()
         Assert.True(avviato.WaitOne(15000), "il dispositivo non si avvia")
