@@ -142,7 +142,7 @@ Partial Public Class Procedura_guidata
         Dim bb As String = s.Substring(0, s.IndexOf(","))
         Dim mb As Integer = Integer.Parse(bb)
         s = s.Substring(s.IndexOf(",") + 1)
-        bb = cmbModbusBaud.Items(Integer.Parse(bb))
+        bb = cmbModbusBaud.Items(mb)
         bb = bb.Substring(0, bb.IndexOf(" "))
 
         Dim pp As String = s.Substring(0, s.IndexOf(","))
@@ -350,8 +350,7 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
-            Dim reply() As Integer = {}
-            Dim sreply() As Byte = {}
+            Dim sreply() As Byte
 
             pBar1.Value = 30
 
@@ -359,7 +358,7 @@ Partial Public Class Procedura_guidata
             ' Register 9 has the new address in the high byte and the parity index in the low
             ' byte. Register 10 has the baud index in the high byte and the response delay in the
             ' low byte.
-            ReDim reply(10)
+            Dim reply(10) As Integer
             reply(9) = (NumericUpDownModbusNewAddr.Value * 256)
             reply(9) = reply(9) + ComboBoxNewParity.SelectedIndex
             reply(10) = ComboBoxNewBaud.SelectedIndex * 256
@@ -386,7 +385,7 @@ Partial Public Class Procedura_guidata
                 Return False
             End If
             pBar1.Value = 60
-            sreply = mRtu.Write_Single_Register(130, 4660)
+            mRtu.Write_Single_Register(130, 4660)
 
             pBar1.Value = 100
             mCom.Serial_Close()
@@ -488,15 +487,13 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 300
-            Dim reply() As Integer = {}
+            Dim reply() As Integer
 
 
             pBar2.Value = 10
             ' This timeout replaces the 300 ms set above before any request is sent.
             mRtu.Timeout = 5000
-            Dim sreply() As Byte = {}
-            ReDim sreply(2)
-            sreply = mRtu.Write_Single_Register(130, 4660)
+            mRtu.Write_Single_Register(130, 4660)
             pBar2.Value = 22
             If offline_Type = 0 Then
                 reply = mRtu.Read_Holding_Registers(23, 11)
@@ -531,18 +528,14 @@ Partial Public Class Procedura_guidata
                 Return False
             End If
             ComboBoxPresenzaTA.SelectedIndex = reply(0) And 1
-            sw2_conf = CInt(reply(0) And 255)
+            sw2_conf = reply(0) And 255
             aggiornaConfigurazione_Da_SW2()
 
             pBar2.Value = 100
 
             mCom.Serial_Close()
             aggiornaPaginaConfigurazione()
-            If offline_Type = 0 Then
-                visualizzaMsg(My.Resources.ReadOk)
-            Else
-                visualizzaMsg(My.Resources.ReadOk)
-            End If
+            visualizzaMsg(My.Resources.ReadOk)
 
             Return True
         Catch ex As Exception

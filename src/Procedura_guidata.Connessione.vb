@@ -282,10 +282,8 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function ricercaOffline() As Boolean
-        Dim c() As String = New String() {}
-
         ' scorro tutte le COM
-        c = mCom.Get_Serial()
+        Dim c() As String = mCom.Get_Serial()
 
         ' ordino le COM in ordine inverso e le inserisco nella combo
         Array.Sort(c)
@@ -408,10 +406,8 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 300
             mRtu.Address = addr
 
-            Dim reply() As Integer = New Integer() {}
-
             ' richiesta dati
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(0, 1)
 
             If reply.Length = 1 Then
                 ' calcolo ID
@@ -441,10 +437,8 @@ Partial Public Class Procedura_guidata
     End Function
 
     Private Sub getfwcode()
-        Dim reply() As Integer = New Integer() {}
-
         ' richiesta dati
-        reply = mRtu.Read_Holding_Registers(&H384, 1)
+        Dim reply() As Integer = mRtu.Read_Holding_Registers(&H384, 1)
 
         ' Only values from 1 to &H3F3E are taken. Hex then turns the value into text that is
         ' stored back into the Integer, so &H0123 becomes 123, not 291.

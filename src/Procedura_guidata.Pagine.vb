@@ -412,7 +412,7 @@ Partial Public Class Procedura_guidata
                 rcvModbusError(Nothing)
                 Exit Sub
             End If
-            sw2_conf = CInt(reply(0) And 255)
+            sw2_conf = reply(0) And 255
             aggiornaConfigurazione_Da_SW2()
 
             stato = 13
