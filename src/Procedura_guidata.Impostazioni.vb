@@ -4,13 +4,9 @@ Partial Public Class Procedura_guidata
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' components stays Nothing when the designer adds no components, and managed objects are
-        ' released only when disposing is True, not from the finalizer.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' The base call runs in every case, so the form's own resources are released even without
-        ' components.
         MyBase.Dispose(disposing)
     End Sub
 
@@ -30,9 +26,5 @@ Partial Public Class Procedura_guidata
 
     'Path Assoluti
     Public Shared default_ini As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "default.s203t")
-    ''' <summary>
-    ''' Both paths are fixed once at type load from the executable's folder, not from the working
-    ''' folder.
-    ''' </summary>
     Public Shared default_ini_ta As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "default.s203ta")
 End Class

@@ -12,10 +12,6 @@ Partial Public Class Procedura_guidata
     Friend WithEvents picLedErroreFaseC As System.Windows.Forms.PictureBox
     Friend WithEvents picLedErroreFaseB As System.Windows.Forms.PictureBox
     Friend WithEvents DratefenGroupBox5 As DratefenGroupBox
-    ''' <summary>
-    ''' The eight images for the second switch bank are separate fields as well, and each must be
-    ''' updated by name.
-    ''' </summary>
     Friend WithEvents picSW2_3 As System.Windows.Forms.PictureBox
     Friend WithEvents Label85 As System.Windows.Forms.Label
     Friend WithEvents picSW2_2 As System.Windows.Forms.PictureBox
@@ -45,39 +41,16 @@ Partial Public Class Procedura_guidata
     Friend WithEvents Label45 As System.Windows.Forms.Label
     Friend WithEvents Label_version As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' Dim at class scope declares a Private field. cult starts as Nothing, mode as 0 and
-    ''' flag_test_configurazione as False.
-    ''' </summary>
     Dim cult As String
     Dim mode As Integer
     Dim flag_test_configurazione As Boolean
-    ''' <summary>
-    ''' inifile is the only Public field here, so code outside the form can read or replace it at
-    ''' any time. It is Nothing until something assigns it.
-    ''' </summary>
     Public inifile As String
-    ''' <summary>
-    ''' mCom and mRtu start as Nothing. Any member call on either before it is assigned throws
-    ''' NullReferenceException, so every path that talks to the device must assign them first.
-    ''' </summary>
     Private mCom As Controlli.clsSeriale
     Private mRtu As Controlli.clsModbus
-    ''' <summary>
-    ''' tabs() has no length until a ReDim or an array assignment. Indexing it before then throws
-    ''' NullReferenceException, and indexing past its upper bound throws IndexOutOfRangeException.
-    ''' </summary>
     Private tabs() As TabPage
-    ''' <summary>
-    ''' stato starts at 0 before any code assigns it.
-    ''' </summary>
     Private stato As Integer
 
 #Region "Ricerca automatica dispositivi"
-    ''' <summary>
-    ''' ricautComs starts as Nothing, and the four Integer fields below start at 0. Any state
-    ''' carried over between scans stays in these fields until it is overwritten.
-    ''' </summary>
     Private ricautComs() As String
     Private ricautIndCom As Integer
     Private ricautBaud As Integer
@@ -86,10 +59,6 @@ Partial Public Class Procedura_guidata
 #End Region
 
 #Region "Ini file configurazione macchina"
-    ''' <summary>
-    ''' These key names start as Nothing. Data saved under one set of names is found only by lookups
-    ''' that use the same names, so renaming a key leaves values stored under the old name unread.
-    ''' </summary>
     Private sezMain As String
     Private KeyTAonOff As String
     Private KeyTARatio As String
@@ -106,10 +75,6 @@ Partial Public Class Procedura_guidata
 #End Region
 
 #Region "Ini file configurazione modbus"
-    ''' <summary>
-    ''' The same holds for these key names: they are Nothing until assigned, and renaming one leaves
-    ''' values stored under the old name unread.
-    ''' </summary>
     Private keyModConfiguration As String
     Private keyModAddr As String
     Private keyModBaud As String
@@ -117,11 +82,6 @@ Partial Public Class Procedura_guidata
     Private keyModResponse As String
 #End Region
 
-    ''' <summary>
-    ''' VALIs starts as Nothing, and dimVALIS is a separate Integer that starts at 0. ReDim on VALIs
-    ''' does not change dimVALIS, so any code that treats dimVALIS as the usable length has to
-    ''' update it alongside the array.
-    ''' </summary>
     Private VALIs() As Integer
     Private dimVALIS As Integer
     Private wkdir As String
@@ -134,9 +94,6 @@ Partial Public Class Procedura_guidata
     Private ra_addr_max As Integer ' Indirizzo di max lettura da effettuare
     Private ra_total As Integer ' Totale numero da leggere
     Private ra_tent As Integer ' Numero tentativo
-    ''' <summary>
-    ''' ra_newAddr starts as False.
-    ''' </summary>
     Private ra_newAddr As Boolean
 
     ' Come si opera: il dispositivo deve essere collegato via seriale
@@ -164,16 +121,9 @@ Partial Public Class Procedura_guidata
     Private sw2_conf As Integer
 
 
-    ''' <summary>
-    ''' goTest starts as False.
-    ''' </summary>
     Private goTest As Boolean
 
 #Region "Variabili ad uso globale"
-    ''' <summary>
-    ''' These Boolean fields start as False. statoFasiBeC is stored separately from statoFaseB and
-    ''' statoFaseC, so changing one of them does not change the others.
-    ''' </summary>
     Private azzeraEnergia As Boolean
     Private statoFasiBeC As Boolean
     Private statoFaseA As Boolean
