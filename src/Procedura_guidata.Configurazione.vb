@@ -333,23 +333,7 @@ Partial Public Class Procedura_guidata
             If mCom.Serial_isOpen Then
                 mCom.Serial_Close()
             End If
-            Dim ss As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
-            ss = ss.Substring(0, ss.IndexOf(" "))
-
-            Dim par As System.IO.Ports.Parity
-            If cmbModbusParity.SelectedIndex = 0 Then
-                par = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 2 Then
-                par = Parity.Even
-            Else
-                par = Parity.Odd
-            End If
-
-            mCom.Serial_Open(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), ss, par, 8, StopBits.One, 300, IO.Ports.Handshake.None)
-            mRtu.Modbus_setSerial(mCom)
-            mRtu.nRetry = 3
-            mRtu.Address = numModbusAddr.Value
-            mRtu.Timeout = 1000
+            apriSeriale()
             Dim sreply() As Byte
 
             pBar1.Value = 30
@@ -472,26 +456,12 @@ Partial Public Class Procedura_guidata
                 mCom.Serial_Close()
             End If
 
-            Dim ss As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
-            ss = ss.Substring(0, ss.IndexOf(" "))
-            Dim par As System.IO.Ports.Parity
-            If cmbModbusParity.SelectedIndex = 0 Then
-                par = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 2 Then
-                par = Parity.Even
-            Else
-                par = Parity.Odd
-            End If
-            mCom.Serial_Open(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), ss, par, 8, StopBits.One, 300, IO.Ports.Handshake.None)
-            mRtu.Modbus_setSerial(mCom)
-            mRtu.nRetry = 3
-            mRtu.Address = numModbusAddr.Value
-            mRtu.Timeout = 300
+            apriSeriale()
             Dim reply() As Integer
 
 
             pBar2.Value = 10
-            ' This timeout replaces the 300 ms set above before any request is sent.
+            ' the read from the device waits longer than apriSeriale's 1000 ms
             mRtu.Timeout = 5000
             mRtu.Write_Single_Register(130, 4660)
             pBar2.Value = 22

@@ -120,6 +120,32 @@ Partial Public Class Procedura_guidata
         btnAvanti.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Apre la porta con i parametri della connessione scelta, se non e' gia' aperta.
+    ''' </summary>
+    Private Sub apriSeriale()
+        If mCom.Serial_isOpen() Then
+            Exit Sub
+        End If
+
+        Dim b As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
+        b = b.Substring(0, b.IndexOf(" "))
+        Dim par As IO.Ports.Parity
+        If cmbModbusParity.SelectedIndex = 0 Then
+            par = IO.Ports.Parity.None
+        ElseIf cmbModbusParity.SelectedIndex = 2 Then
+            par = IO.Ports.Parity.Even
+        Else
+            par = IO.Ports.Parity.Odd
+        End If
+
+        mCom.Serial_Open(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), b, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
+        mRtu.Modbus_setSerial(mCom)
+        mRtu.nRetry = 3
+        mRtu.Timeout = 1000
+        mRtu.Address = numModbusAddr.Value
+    End Sub
+
 #End Region
 
 #Region "Configurazione"
@@ -308,30 +334,6 @@ Partial Public Class Procedura_guidata
 #End Region
 
 #Region "Pagina di test"
-
-    ''' <summary>
-    ''' Apre la porta con i parametri della connessione scelta, se non e' gia' aperta.
-    ''' </summary>
-    Private Sub apriSeriale()
-        If mCom.Serial_isOpen() Then
-            Exit Sub
-        End If
-
-        Dim b As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
-        b = b.Substring(0, b.IndexOf(" "))
-        Dim par As IO.Ports.Parity = IO.Ports.Parity.None
-        If cmbModbusParity.SelectedIndex = 1 Then
-            par = IO.Ports.Parity.Odd
-        ElseIf cmbModbusParity.SelectedIndex = 2 Then
-            par = IO.Ports.Parity.Even
-        End If
-
-        mCom.Serial_Open(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), b, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
-        mRtu.Modbus_setSerial(mCom)
-        mRtu.nRetry = 3
-        mRtu.Timeout = 1000
-        mRtu.Address = numModbusAddr.Value
-    End Sub
 
     ''' <summary>
     ''' Ogni tick azzera l'energia se richiesto, legge il blocco delle misure (registri 200-236)
