@@ -17,6 +17,10 @@ Public Module UI
         SyncLock pronto
             If ctl IsNot Nothing Then Return
             Dim t As New Threading.Thread(Sub()
+                                    ' System.Drawing prima del primo controllo: sotto Mono, lasciato a
+                                    ' New Control(), a volte non finisce mai di avviarsi
+                                    Using New Drawing.Bitmap(1, 1)
+                                    End Using
                                     Dim c As New Control()
                                     c.CreateControl()
                                     Dim h As IntPtr = c.Handle
