@@ -3,7 +3,8 @@ Public Class ConnessioneTests
     Private Shared Function ricercaAutomatica(f As Procedura_guidata) As Boolean
         Clic(f.btnAvanti)
         Clic(f.btnRicercaAut)
-        Return Attendi(Function() Campo(f, "stato") <> 2, 30)
+        ' la ricerca cambia stato prima di mostrare il suo messaggio: finita quando il messaggio e' chiuso
+        Return Attendi(Function() Campo(f, "stato") <> 2 AndAlso Not Application.OpenForms.OfType(Of Controlli.frmVisualizzaMessaggio)().Any(Function(m) m.Visible), 30)
     End Function
 
     <Theory>
